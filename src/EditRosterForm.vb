@@ -124,7 +124,7 @@ Friend Class EditRosterForm
     Dim wf As New EditWrestlerForm()
     Dim w As New Wrestler()
     Dim n As Integer
-    w.MyTeam() = Me.m_team
+    w.MyTeam = Me.m_team
     ' The count is taken before the dialog so that only an actual addition enables Save.
     n = Me.m_team.getCount
     wf.Setup(w, "Add New Wrestler", False)

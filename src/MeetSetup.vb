@@ -228,7 +228,7 @@ Public Class MeetSetup
     Private Sub DisplayStatsFor(ByRef guy As Wrestler)
         currentMatches.Text = "Current matches for " & guy.FullName & " :"
         matchesSoFar.Rows.Clear()
-        For Each b In guy.Bouts
+        For Each b As Bout In guy.Bouts
             Dim opp As Wrestler = b.Wrestler2
             ' A bout may hold this wrestler on either side; the opponent is whichever side is not
             ' this wrestler.
@@ -379,7 +379,7 @@ Public Class MeetSetup
             .Rows.Clear()
             ' One row per position, as many as the fullest mat has. Shorter mats leave their lower
             ' cells blank.
-            For r = 0 To maxBouts - 1
+            For r As Integer = 0 To maxBouts - 1
                 .Rows.Add()
                 Dim Row = .Rows(r)
                 fillInRow(Row, r)
@@ -406,7 +406,7 @@ Public Class MeetSetup
         ' m_currRow, so a roster row must have been entered first.
         Dim w2 As Wrestler = GetCurrentWrestler()
         Dim b As New Bout
-        b.AddBout(w1, w2)
+        b.AddBout(w1, w2, Nothing)
         LoadOpposition()
         UpdateWrestler()
         IsDirty = True
@@ -601,7 +601,7 @@ Public Class MeetSetup
         Dim unratedBouts = New List(Of Bout)
 
         For Each m In MeetMats
-            For Each b In m.Bouts
+            For Each b As Bout In m.Bouts
                 b.DefaultMat = Nothing
                 b.OnMat = Nothing
                 unratedBouts.Add(b)
@@ -612,7 +612,7 @@ Public Class MeetSetup
 
         NewMeetForm.ShowDialog()
 
-        For Each b In unratedBouts
+        For Each b As Bout In unratedBouts
             ' Bouts missing either wrestler are left off every mat.
             If b.Wrestler1 IsNot Nothing And b.Wrestler2 IsNot Nothing Then
                 b.AssignNewMat()
