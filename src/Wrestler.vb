@@ -93,7 +93,7 @@ Friend Class Wrestler
             m_age = DateDiff(DateInterval.Month, m_birthday, Now()) / 12.0
             ' This truncates to one decimal: 1091.67 rounds to 1092, \10 gives 109, and /10 gives
             ' 10.9.
-            m_age = CLng(m_age * 100.0) \ 10.0 / maxWeightPct
+            m_age = (CLng(m_age * 100.0) \ 10.0) / maxWeightPct
             ' Birthday and age are already stored when this throws.
             If Not ValidateAge(m_age) Then
                 Throw New Exception("Invalid Birthday")
