@@ -248,7 +248,7 @@ Friend Class Wrestler
         m_firstName = ""
         m_lastName = ""
         ' Going through the setter derives Age, and it throws if that age falls outside 2 to 25.
-        Birthday = #1/1/2001#
+        Birthday = Today.AddYears(-10)
         m_experience = 0
         m_skill = 0
         m_weight = 0.0
