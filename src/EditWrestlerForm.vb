@@ -138,6 +138,18 @@ Friend Class EditWrestlerForm
         End Try
     End Sub
 
+    Private Sub experience_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles experience.Validated
+        Try
+            m_wrestler.Experience = experience.SelectedIndex
+        Catch ex As Exception
+        End Try
+    End Sub
+    Private Sub skill_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles skill.Validated
+        Try
+            m_wrestler.Skill = skill.SelectedIndex + 1
+        Catch ex As Exception
+        End Try
+    End Sub
     Private Sub Birthday_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles BirthdayPicker.Validated
         Try
             m_wrestler.Birthday = BirthdayPicker.Value
