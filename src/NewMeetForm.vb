@@ -45,7 +45,7 @@ Friend Class NewMeetForm
             'Clear the old data
             .Rows.Clear()
             For indx = 0 To CShort(GetNumTeams() - 1)
-                Dim newRow() As Object = {Pairings.teams.Item(indx).TeamSymbol, Pairings.teams.Item(indx).TeamName, ""}
+                Dim newRow() As Object = {Pairings.teams.Item(indx).TeamSymbol, Pairings.teams.Item(indx).TeamName}
                 .Rows.Add(newRow)
                 ' Rows were cleared above, so row indx matches team indx.
                 .Rows(indx).DefaultCellStyle.ForeColor = teams.Item(indx).TeamColor
