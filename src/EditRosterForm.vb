@@ -19,7 +19,7 @@ Friend Class EditRosterForm
   End Enum
   Private m_team As Team
   Private m_stFont As Font = New Font(Me.DefaultFont.Name, Me.DefaultFont.Size, FontStyle.Strikeout, GraphicsUnit.Point, CType(0, Byte))
-  Private m_notThereColor As Color = Color.FromArgb(&H808080)
+  Private m_notThereColor As Color = Color.FromArgb(&HFF808080)
   Private Property inteam As Object
   Sub setupRow(ByRef w As Wrestler)
     ' Birthday is shown as short-date text, so validation has to convert the edited text back to a
@@ -108,6 +108,10 @@ Friend Class EditRosterForm
       e.Cancel = True
       Me.ErrorOutt.Text = ex.Message
     End Try
+  End Sub
+  Private Sub TeamRosterGrid_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles TeamRosterGrid.DataError
+    ' Mono refuses a value of the wrong type here, before CellValidating runs.
+    Me.ErrorOutt.Text = e.Exception.Message
   End Sub
   Private Sub Browse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Browse.Click
     If MsgBox("Are you sure you want to change roster files? All current changes will be lost.", MsgBoxStyle.YesNo, "Are you sure?") = MsgBoxResult.Yes Then
