@@ -595,8 +595,9 @@ Public Class MeetSetup
         ' get new mats
 
         Me.Close()
-        ' Closing runs FormClosing, so the save prompt comes before the mats are emptied.
-        Me.Dispose()
+        ' Closing runs FormClosing, so the save prompt comes before the mats are emptied. Hiding
+        ' rather than disposing here keeps Mono from failing on the menu that is still open.
+        Me.Hide()
 
         Dim unratedBouts = New List(Of Bout)
 
@@ -619,7 +620,7 @@ Public Class MeetSetup
             End If
         Next
 
-        ' A fresh form is needed because this one was disposed above.
+        ' A fresh form is needed because this one was closed above.
         Dim New_MeetSetup As New MeetSetup
         New_MeetSetup.ShowDialog()
 
