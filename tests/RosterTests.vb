@@ -18,4 +18,35 @@ Public Class RosterTests
         Assert.Same(t, ann.MyTeam)
         Assert.Equal("Bob Ray", t.GetMember(1).FullName)
     End Sub
+
+    <Fact>
+    Public Sub WriteRosterIsReadBackTheSame()
+        Dim t = NewTeam("HOM", "Ann,Lee,70.5,10,2,3", "Bob,Ray,82,12,0,1")
+        t.TeamFileName = IO.Path.GetTempFileName()
+        t.WriteRoster()
+
+        Dim back As New Team With {.TeamFileName = t.TeamFileName}
+        back.ImportRoster()
+        Assert.Equal(2, back.getCount())
+        For i As Integer = 0 To 1
+            Dim w = t.GetMember(i), r = back.GetMember(i)
+            Assert.Equal(w.FullName, r.FullName)
+            Assert.Equal(w.Weight, r.Weight)
+            Assert.Equal(w.Birthday, r.Birthday)
+            Assert.Equal(w.Experience, r.Experience)
+            Assert.Equal(w.Skill, r.Skill)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub AddNewMemberNamesTheRowAndItsFault()
+        Dim t As New Team
+        Dim shortRow = Assert.Throws(Of Exception)(Sub() t.AddNewMember({"Ann", "Lee", "70"}))
+        Assert.Equal("'Ann, Lee, 70, '" & vbCrLf & "Not enough values supplied", shortRow.Message)
+
+        Dim badValue = Assert.Throws(Of Exception)(Sub() t.AddNewMember({"Ann", "Lee", "x", "1/1/2016", "2", "3"}))
+        Assert.StartsWith("'Ann, Lee, x, 1/1/2016, 2, 3, '" & vbCrLf, badValue.Message)
+        Assert.Contains("""x""", badValue.Message)
+        Assert.Equal(0, t.getCount())
+    End Sub
 End Class

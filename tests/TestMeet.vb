@@ -6,7 +6,7 @@
 ''' </summary>
 Friend Module TestMeet
     Public Function NewTeam(symbol As String, ParamArray rows As String()) As Team
-        Dim t As New Team With {.TeamName = symbol & " Club", .TeamSymbol = symbol, .TeamColor = Color.Blue}
+        Dim t As New Team With {.TeamFileName = symbol & ".csv", .TeamName = symbol & " Club", .TeamSymbol = symbol, .TeamColor = Color.Blue}
         For Each row In rows
             Dim parts = row.Split(","c)
             ' The fourth field is an age in years, turned into a birthday.
