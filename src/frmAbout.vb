@@ -4,8 +4,4 @@ Friend Class frmAbout
         TitleLabel.Text = My.Application.Info.Title
         VersionLabel.Text = "Version " & My.Application.Info.Version.ToString()
     End Sub
-
-    Private Sub OKButton_Click(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles OKButton.Click
-        Me.Close()
-    End Sub
 End Class
