@@ -143,7 +143,7 @@
         Me.Label6.Location = New System.Drawing.Point(12, 168)
         Me.Label6.Name = "Label6"
         Me.Label6.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label6.Size = New System.Drawing.Size(94, 15)
+        Me.Label6.Size = New System.Drawing.Size(94, 16)
         Me.Label6.TabIndex = 10
         Me.Label6.Text = "Skill:"
         Me.Label6.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -157,7 +157,7 @@
         Me.Label5.Location = New System.Drawing.Point(12, 137)
         Me.Label5.Name = "Label5"
         Me.Label5.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Label5.Size = New System.Drawing.Size(94, 15)
+        Me.Label5.Size = New System.Drawing.Size(94, 16)
         Me.Label5.TabIndex = 9
         Me.Label5.Text = "Experience:"
         Me.Label5.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -171,7 +171,7 @@
         Me.BirthdayLabel.Location = New System.Drawing.Point(12, 107)
         Me.BirthdayLabel.Name = "BirthdayLabel"
         Me.BirthdayLabel.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.BirthdayLabel.Size = New System.Drawing.Size(94, 15)
+        Me.BirthdayLabel.Size = New System.Drawing.Size(94, 16)
         Me.BirthdayLabel.TabIndex = 8
         Me.BirthdayLabel.Text = "Birthday:"
         Me.BirthdayLabel.TextAlign = System.Drawing.ContentAlignment.TopRight

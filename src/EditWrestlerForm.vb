@@ -51,23 +51,24 @@ Friend Class EditWrestlerForm
     End Sub
 
     ''' <summary>
-    ''' Weight and birthday are shown only when the whole wrestler is valid, so a new or partly
-    ''' filled one starts with an empty weight and a fixed birthday.
+    ''' Weight is shown only when the whole wrestler is valid, so a new or partly filled one starts
+    ''' with an empty weight. The birthday shown is the wrestler's own.
     ''' </summary>
     Private Sub OnLoaded()
         FirstName.Text = m_wrestler.FirstName
         LastName.Text = m_wrestler.LastName
         If m_wrestler.IsValid Then
             weight.Text = CStr(m_wrestler.Weight)
-            BirthdayPicker.Value = m_wrestler.Birthday
         Else
             weight.Text = ""
-            BirthdayPicker.Value = CDate("12/16/2004")
         End If
+        BirthdayPicker.Value = m_wrestler.Birthday
         ' These indexes must lie within the lists filled in Load (0 to 14 and 0 to 4), or setting
-        ' SelectedIndex throws.
+        ' SelectedIndex throws. The skill list starts at "1", so skill 0 shows as 1 and is stored
+        ' as shown.
         experience.SelectedIndex = m_wrestler.Experience
-        skill.SelectedIndex = m_wrestler.Skill
+        skill.SelectedIndex = Math.Max(m_wrestler.Skill - 1, 0)
+        m_wrestler.Skill = skill.SelectedIndex + 1
         ValidateWrestler()
     End Sub
 
@@ -177,9 +178,9 @@ Friend Class EditWrestlerForm
         If (m_isEditOnly) Then
             Me.Close()
         ElseIf m_wrestler.IsValid Then
-            ' A fresh wrestler replaces the added one so the next can be entered.
+            ' A fresh wrestler of the same team replaces the added one so the next can be entered.
             m_wrestler.MyTeam.AddMember(m_wrestler)
-            m_wrestler = New Wrestler
+            m_wrestler = New Wrestler With {.MyTeam = m_wrestler.MyTeam}
             OnLoaded()
         End If
     End Sub
