@@ -60,6 +60,7 @@ Class Team
     End Sub
 
     Public Sub RemoveMember(ByVal w As Wrestler)
+        w.RemoveAllMatches()
         m_members.Remove(w)
     End Sub
 
@@ -165,6 +166,8 @@ Class Team
 
     Public Sub ImportRoster()
         ' The roster is cleared before the file check, so a missing file leaves the team empty.
+        ' The members' bouts leave the mats and their opponents with them.
+        m_members.ForEach(Sub(w) w.RemoveAllMatches())
         m_members.Clear()
         If Not IO.File.Exists(TeamFileName) Then
             MessageBox.Show("Cannot open team file " + TeamFileName, "Missing file", MessageBoxButtons.OK)

@@ -49,4 +49,25 @@ Public Class RosterTests
         Assert.Contains("""x""", badValue.Message)
         Assert.Equal(0, t.getCount())
     End Sub
+
+    <Fact>
+    Public Sub AWrestlerLeavingTheRosterTakesHisBoutsOffTheMatsAndHisOpponents()
+        Dim home = NewTeam("HOM", "Ann,Lee,70,10,2,3", "Cy,Poe,72,10,2,3")
+        Dim away = NewTeam("AWY", "Bob,Ray,71,10,2,3")
+        StartMeet(2, home, away)
+        Dim ann = home.GetMember(0), cy = home.GetMember(1), bob = away.GetMember(0)
+        Dim first As New Bout, second As New Bout
+        first.AddBout(ann, bob, Nothing)
+        second.AddBout(cy, bob, Nothing)
+
+        home.RemoveMember(ann)
+        Assert.Equal(0, ann.NumberOfBouts())
+        Assert.Equal({second}, bob.Bouts)
+        Assert.Equal({second}, MeetMats.SelectMany(Function(m) m.Bouts))
+
+        away.TeamFileName = IO.Path.GetTempFileName()
+        away.ImportRoster()
+        Assert.Equal(0, cy.NumberOfBouts())
+        Assert.Empty(MeetMats.SelectMany(Function(m) m.Bouts))
+    End Sub
 End Class
