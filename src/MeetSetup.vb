@@ -183,10 +183,12 @@ Public Class MeetSetup
 
             .Sort(.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
             If .Rows.Count > 0 Then
-                ' Making a cell current raises RowEnter, which updates m_currRow and the
-                ' opposition lists.
+                ' Making a cell current raises RowEnter only when the current row changes, so
+                ' m_currRow and the opposition lists are updated here as well.
                 .CurrentCell = .Rows(0).Cells(0)
                 .Rows(0).Selected = True
+                m_currRow = .Rows(0)
+                LoadOpposition()
             End If
             .SelectionMode = DataGridViewSelectionMode.FullRowSelect
         End With
