@@ -264,6 +264,8 @@ Friend Module Wrestling
         RootObj.TeamName = My.Settings.HomeTeamName
         RootObj.TeamSymbol = My.Settings.HomeTeamSymbol
         RootObj.TeamColor = My.Settings.HomeTeamColor
+        ' Mono saves a colour left at its default as an empty value, which reads back as Empty.
+        If RootObj.TeamColor.IsEmpty Then RootObj.TeamColor = Color.FromName(My.Settings.Properties("HomeTeamColor").DefaultValue)
 
         While True
 
