@@ -106,12 +106,12 @@ Friend Class EditWrestlerForm
     Private Sub weight_Validated(ByVal eventSender As Object, ByVal e As System.EventArgs) Handles weight.Validated
         Try
             m_wrestler.Weight = CDbl(weight.Text)
-            ValidateWrestler()
         Catch ex As Exception
-            ' Empty or non-numeric text sets the weight to 0 and clears the box.
-            m_wrestler.Weight = 0
-            weight.Text = ""
+            ' A weight that cannot be read or that the wrestler refuses is not stored, and the box
+            ' shows the weight the wrestler holds: empty while it has no valid one.
+            weight.Text = If(m_wrestler.IsValidWeight, CStr(m_wrestler.Weight), "")
         End Try
+        ValidateWrestler()
     End Sub
 
     Private Sub experience_Validating(ByVal eventSender As Object, ByVal eventArgs As CancelEventArgs) Handles experience.Validating

@@ -45,4 +45,33 @@ Public Class AddWrestlerTests
         Assert.Equal(shownSkill, second.Skill)
         Assert.Equal(shownBirthday, second.Birthday.Date)
     End Sub
+
+    <Fact>
+    Public Sub AWeightThatIsEmptyOrRefusedIsNotStoredAndTheDialogStaysOpen()
+        Dim t = NewTeam("HOM")
+        Using f As New EditWrestlerForm()
+            f.Setup(New Wrestler With {.MyTeam = t}, "Add New Wrestler", False)
+            f.Show()
+            f.FirstName.Text = "Cal"
+            f.LastName.Text = "Day"
+            f.ValidateChildren()
+            f.weight.Text = "7067"
+            f.ValidateChildren()
+            Assert.True(f.Visible)
+            Assert.Equal("", f.weight.Text)
+            Assert.False(f.DoneButton.Enabled)
+            f.DoneButton.PerformClick()
+            Assert.Equal(0, t.getCount())
+
+            ' A refused weight after a good one leaves the good one shown and stored.
+            f.weight.Text = "70"
+            f.ValidateChildren()
+            f.weight.Text = "20"
+            f.ValidateChildren()
+            Assert.Equal("70", f.weight.Text)
+            f.DoneButton.PerformClick()
+        End Using
+        Assert.Equal(1, t.getCount())
+        Assert.Equal(70.0, t.GetMember(0).Weight)
+    End Sub
 End Class
