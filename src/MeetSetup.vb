@@ -175,6 +175,7 @@ Public Class MeetSetup
 
         With PairingsTeamGrid
             .Rows.Clear()
+            m_currRow = Nothing
             For Each w As Wrestler In m_currentTeam.Members
                 If w.Attending Then
                     AddWrestlerToRow(PairingsTeamGrid, w, 0)
@@ -189,6 +190,9 @@ Public Class MeetSetup
                 .Rows(0).Selected = True
                 m_currRow = .Rows(0)
                 LoadOpposition()
+            Else
+                matchesSoFar.Rows.Clear()
+                opposition.Rows.Clear()
             End If
             .SelectionMode = DataGridViewSelectionMode.FullRowSelect
         End With
