@@ -228,9 +228,10 @@ Class Team
 
     Public Sub ReadFromXML(root As XElement)
         Dim w As Wrestler
-        ' Replaces the id assigned in New with the saved one. Wrestlers are appended to any
-        ' existing members.
+        ' Replaces the id assigned in New with the saved one, and moves the counter past it so
+        ' later teams get ids of their own. Wrestlers are appended to any existing members.
         m_teamid = CInt(root.Attribute("ID").Value)
+        If m_teamid >= s_highestTeamId Then s_highestTeamId = m_teamid + 1
         TeamFileName = root.Attribute("File").Value
         TeamName = root.Attribute("Name").Value
         TeamSymbol = root.Attribute("Symbol").Value

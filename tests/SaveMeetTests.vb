@@ -58,4 +58,16 @@ Public Class SaveMeetTests
         Assert.True(cal.LeaveEarly)
         Assert.Equal(12.0, cal.Age)
     End Sub
+
+    <Fact>
+    Public Sub ATeamAddedAfterOpeningAMeetTakesAnIdNoOpenedTeamHas()
+        ' The saved id is one that the next new team would otherwise be given again.
+        Dim file = TempMeetFile()
+        Dim savedId = New Team().TeamId + 2
+        Dim meet = <Meet Version="3000"><Team ID=<%= savedId %> File="a.csv" Name="A Club" Symbol="A" Color="-16776961"/></Meet>
+        meet.Save(file)
+        Assert.False(RecallMeetXML(file))
+        Assert.Equal(savedId, teams(0).TeamId)
+        Assert.NotEqual(savedId, New Team().TeamId)
+    End Sub
 End Class
