@@ -19,17 +19,17 @@ Friend Class TeamForm
 	Private Sub findFile_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles findFile.Click
 		Dim tf As OpenFileDialog =New OpenFileDialog
 		
-		' Preset so a cancelled dialog leaves this same path in the box.
+		' Preset to the stored file; a cancelled dialog leaves the box as it is.
 		tf.FileName = m_team.TeamFileName
 		tf.Filter = "*.csv|*.csv|*.txt|*.txt|*.*|*.*"
 		
 		Try 
-			tf.ShowDialog
-			If Err.Number = 0 Then
+			If tf.ShowDialog = DialogResult.OK Then
 				TeamName.Text = tf.FileName
 			End If
 		catch ex AS Exception
 		End Try
+		tf.Dispose()
 		
 	End Sub
 	

@@ -38,4 +38,24 @@ Friend Module TestMeet
         IO.Directory.CreateDirectory(folder)
         Return IO.Path.Combine(folder, "meet.wrs")
     End Function
+
+    ''' <summary>
+    ''' Runs the action, closing the modal dialog it opens as a user's Cancel or Escape would, and
+    ''' returns that dialog's title (Nothing when none opened).
+    ''' </summary>
+    Public Function CloseDialogOpenedBy(action As Action) As String
+        Dim title As String = Nothing
+        Using t As New Windows.Forms.Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   Dim d = Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form)().FirstOrDefault(Function(x) x.Modal)
+                                   If d IsNot Nothing And title Is Nothing Then
+                                       title = d.Text
+                                       d.Close()
+                                   End If
+                               End Sub
+            t.Start()
+            action()
+        End Using
+        Return title
+    End Function
 End Module

@@ -1,0 +1,12 @@
+Public Class TeamFormTests
+    <Fact>
+    Public Sub ACancelledBrowseKeepsTheTypedRosterFile()
+        Using f As New TeamForm()
+            f.Setup("Information for Home Team", NewTeam("HOM"))
+            f.Show()
+            f.TeamName.Text = "typed.csv"
+            Assert.NotNull(CloseDialogOpenedBy(Sub() f.findFile.PerformClick()))
+            Assert.Equal("typed.csv", f.TeamName.Text)
+        End Using
+    End Sub
+End Class
