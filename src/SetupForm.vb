@@ -28,7 +28,7 @@ Friend Class SetupForm
 
 	Private Sub Done_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Done.Click
         ' Any failure, such as text that won't convert to Short, jumps to the handler. The
-        ' remaining settings and Save are skipped, yet the form still closes.
+        ' remaining settings and Save are skipped, and the form stays open with the fault shown.
         On Error GoTo UI_ErrorHandler
         ' The lists are rebuilt so each holds exactly ten entries in mat order, which needs
         ' AllMats to have at least ten.
@@ -58,8 +58,12 @@ Friend Class SetupForm
 
         My.Settings.Save()
 
-' Also reached on success, so Close runs on both paths.
+' Also reached on success, when there is no error and the form closes.
 UI_ErrorHandler:
+        If Err.Number <> 0 Then
+            MsgBox("Error: " & Err.Description, MsgBoxStyle.OkOnly, "Error Saving Settings")
+            Exit Sub
+        End If
         Me.Close()
     End Sub
 
