@@ -160,7 +160,12 @@ Friend Class EditRosterForm
     End If
   End Sub
   Private Sub RosterMenuStrip_Opening(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles RosterMenuStrip.Opening
-    ' The menu text and check marks are refreshed from the current row each time it opens.
+    ' The menu text and check marks are refreshed from the current row each time it opens. With no
+    ' current row there is nobody for the menu to act on, so it stays shut.
+    If Me.TeamRosterGrid.CurrentRow Is Nothing Then
+      e.Cancel = True
+      Return
+    End If
     Dim w As Wrestler = CType(Me.TeamRosterGrid.CurrentRow.Cells.Item(WrestlerCol.Wrestler).Value, Wrestler)
     Me.PermanentlyRemoveFromRosterToolStripMenuItem.Text = "Permanently Remove '" & w.FullName & "' From Roster"
     Me.LeaveEarlyToolStripMenuItem.Checked = w.LeaveEarly

@@ -70,4 +70,14 @@ Public Class RosterTests
         Assert.Equal(0, cy.NumberOfBouts())
         Assert.Empty(MeetMats.SelectMany(Function(m) m.Bouts))
     End Sub
+
+    <Fact>
+    Public Sub TheRosterMenuStaysShutWithNoWrestlerCurrent()
+        Using f As New EditRosterForm()
+            f.SetupRoster(NewTeam("HOM"))
+            f.Show()
+            f.RosterMenuStrip.Show(f.TeamRosterGrid, New Point(5, 5))
+            Assert.False(f.RosterMenuStrip.Visible)
+        End Using
+    End Sub
 End Class
