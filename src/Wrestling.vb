@@ -89,7 +89,7 @@ Friend Module Wrestling
         ' First - remove bouts where both guys are past the permitted number of bouts
         For Each theMat As WMat In MeetMats
             boutIndex = 0
-            While boutIndex < theMat.Count - 1
+            While boutIndex < theMat.Count
                 theBout = theMat.GetBout(boutIndex)
                 If theBout.Wrestler1.NumberOfBouts > theBout.Wrestler2.NumberOfBouts Then
                     num1 = theBout.Wrestler1.NumberOfBouts

@@ -31,4 +31,22 @@ Public Class PairingTests
         Next
         Assert.Equal(0, absent.NumberOfBouts())
     End Sub
+
+    <Fact>
+    Public Sub TheLastBoutOnAMatIsDroppedWhenBothWrestlersHaveTooMany()
+        Dim home = NewTeam("HOM", "Adam,Hill,60,10,2,3", "Ben,Hart,60,10,2,3", "Carl,Moss,60,10,2,3")
+        Dim away = NewTeam("AW1", "Gus,Reed,60,10,2,3", "Hal,Stone,60,10,2,3", "Ian,Tate,60,10,2,3")
+        StartMeet(1, home, away)
+        minNumBouts = 0
+        Dim adam = home.GetMember(0), gus = away.GetMember(0)
+        For Each pair In {({adam, away.GetMember(1)}), ({adam, away.GetMember(2)}), ({gus, home.GetMember(1)}), ({gus, home.GetMember(2)}), ({adam, gus})}
+            Dim b As New Bout
+            b.AddBout(pair(0), pair(1), Nothing)
+        Next
+
+        AutoCreateMatches(False)
+
+        Assert.Null(adam.FindBout(gus))
+        Assert.Equal(4, MeetMats(0).Count)
+    End Sub
 End Class
