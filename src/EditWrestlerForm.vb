@@ -117,7 +117,7 @@ Friend Class EditWrestlerForm
     Private Sub experience_Validating(ByVal eventSender As Object, ByVal eventArgs As CancelEventArgs) Handles experience.Validating
         Try
             Dim x As Double = CDbl(experience.Text)
-            If x >= 0 And x <= 7 Then
+            If x >= 0 And x <= 14 Then
                 experience.SelectedIndex = CInt(x)
             End If
         Catch ex As Exception
