@@ -162,7 +162,7 @@ Class WMat
             Dim w As Wrestler = b.HomeWrestler
 
             If w IsNot Nothing Then
-                If w.NumberOfBouts() > 0 And w.Bouts(0).OnMat IsNot Nothing Then
+                If w.NumberOfBouts() > 0 AndAlso w.Bouts(0).OnMat IsNot Nothing Then
                     CanHold = (Me Is w.Bouts(0).OnMat)
 
                     Exit Function
