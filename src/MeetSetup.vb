@@ -295,7 +295,7 @@ Public Class MeetSetup
     End Sub
 
     Private Sub fillInRow(ByRef row As DataGridViewRow, ByVal matchNum As Integer)
-        Dim boldFont As New Font(DefaultFont.Name, DefaultFont.Size, FontStyle.Italic, GraphicsUnit.Point, CType(0, Byte))
+        Static boldFont As New Font(DefaultFont.Name, DefaultFont.Size, FontStyle.Italic, GraphicsUnit.Point, CType(0, Byte))
         Dim icol As Integer = 0
         For Each m As WMat In MeetMats
             Dim b As Bout = m.GetBout(matchNum)
@@ -376,7 +376,7 @@ Public Class MeetSetup
         Dim maxBouts As Integer = 0
         With MatGrid
             ' Captured before Rows.Clear, which resets scrolling. It is -1 when the grid has no
-            ' rows, hence the check before restoring.
+            ' rows, hence the checks before restoring.
             Dim firstScrollingRow As Integer = .FirstDisplayedScrollingRowIndex
             For Each m In MeetMats
                 If m.Count > maxBouts Then maxBouts = m.Count
@@ -393,6 +393,8 @@ Public Class MeetSetup
 
             .ClearSelection()
 
+            ' Fewer rows than before scroll to the last one.
+            If firstScrollingRow >= .Rows.Count Then firstScrollingRow = .Rows.Count - 1
             If firstScrollingRow > 0 Then
                 .FirstDisplayedScrollingRowIndex = firstScrollingRow
             End If
