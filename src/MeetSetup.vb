@@ -36,6 +36,7 @@ Public Class MeetSetup
         Dim d As EditRosterForm = New EditRosterForm
         d.SetupRoster(m_currentTeam)
         d.ShowDialog()
+        d.Dispose()
         ' Marked dirty whatever happened in the dialog.
         IsDirty = True
         LoadGrid()
@@ -228,6 +229,7 @@ Public Class MeetSetup
                                   Handles SetupProgram.Click
         Dim sf = New SetupForm
         sf.ShowDialog()
+        sf.Dispose()
         IsDirty = True
     End Sub
 

@@ -197,6 +197,7 @@ errorHandler:
         Dim rosterForm As New EditRosterForm
         rosterForm.SetupRoster(teams(AttendingGrid.CurrentRow.Index))
 		rosterForm.ShowDialog()
+		rosterForm.Dispose()
 		setupTeamGrid()
 	End Sub
 
@@ -233,6 +234,7 @@ errorHandler:
 		tf.Setup("Add New Visiting Team", theTeam)
 		' Any result other than Cancel counts as a team added.
 		haveTeam = (Windows.Forms.DialogResult.Cancel <> tf.ShowDialog)
+		tf.Dispose()
 
 		'If Add was successful, update the team list on grid
 		If Not haveTeam Then

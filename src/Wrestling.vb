@@ -273,8 +273,10 @@ Friend Module Wrestling
                 TeamForm = New TeamForm
                 TeamForm.Setup("Information for Home Team", RootObj)
                 If TeamForm.ShowDialog = Windows.Forms.DialogResult.Cancel Then
+                    TeamForm.Dispose()
                     Return False
                 End If
+                TeamForm.Dispose()
                 ' The settings are only assigned here, not saved.
                 My.Settings.HomeTeamFileName = RootObj.TeamFileName
                 My.Settings.HomeTeamName = RootObj.TeamName
