@@ -447,7 +447,11 @@ Public Class MeetSetup
 
     Private Sub PairingsMenuStrip_Opening(sender As Object, e As CancelEventArgs) Handles PairingsMenuStrip.Opening
         Dim currentWrestler As Wrestler = GetCurrentWrestler()
-        If currentWrestler Is Nothing Then Return
+        ' With nobody current the menu stays shut rather than name an earlier wrestler.
+        If currentWrestler Is Nothing Then
+            e.Cancel = True
+            Return
+        End If
         NotAttendingToolStripMenuItem.Text = currentWrestler.FullName & " not attending"
         LeaveEarlyToolStripMenuItem.Checked = currentWrestler.LeaveEarly
         ArriveLateToolStripMenuItem.Checked = currentWrestler.ArriveLate

@@ -27,6 +27,8 @@ Public Class MeetSetupTests
             f.NotAttendingToolStripMenuItem.PerformClick()
             Assert.False(bart.Attending)
             Assert.Equal(0, f.opposition.Rows.Count)
+            f.PairingsMenuStrip.Show(f.PairingsTeamGrid, New Point(5, 5))
+            Assert.False(f.PairingsMenuStrip.Visible)
             f.ArriveLateToolStripMenuItem.PerformClick()
             Assert.False(bart.ArriveLate)
 
