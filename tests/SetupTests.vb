@@ -1,10 +1,7 @@
 Public Class SetupTests
     <Fact>
     Public Sub DoneWithANumberItCannotReadSaysSoAndKeepsTheEdits()
-        Using f As New MainForm()
-            f.Show()
-        End Using
-        Pairings.My.Settings.MaxBoutsPerMeet = 5
+        StartMeet(0)
         Pairings.My.Settings.UseDoubleBuffering = True
         Using f As New SetupForm()
             f.Show()
