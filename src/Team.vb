@@ -75,7 +75,7 @@ Class Team
     Public Function findMatch(ByVal theWrestler As Wrestler) As Boolean
         ' For wrestler theWrestler, find (best?) match in this team
         Dim tempBout As Bout
-        Dim bestMatch, bestpick, mems As Short, affin As Object
+        Dim bestMatch, bestpick, memberIndex, affinity As Short
         Dim foundMatch As Boolean = False
 
         ' error checking: make sure the wrestler is attending
@@ -87,14 +87,14 @@ Class Team
         bestMatch = 10000
         bestpick = -1
 
-        For mems = 0 To m_members.Count - 1
-            If m_members(mems).CanWrestle(theWrestler, True, True, True) Then
-                affin = m_members(mems).GetAffinityFor(theWrestler)
+        For memberIndex = 0 To m_members.Count - 1
+            If m_members(memberIndex).CanWrestle(theWrestler, True, True, True) Then
+                affinity = m_members(memberIndex).GetAffinityFor(theWrestler)
                 ' Lowest affinity wins. Because the comparison is strict, a tie keeps the earlier
                 ' member, and an affinity of 10000 or more is never picked.
-                If affin < bestMatch Then
-                    bestMatch = affin
-                    bestpick = mems
+                If affinity < bestMatch Then
+                    bestMatch = affinity
+                    bestpick = memberIndex
                 End If
             End If
         Next
@@ -119,16 +119,16 @@ Class Team
     Public Sub AddNewMember(ByVal parts As String())
         Try
             If parts.Length < 6 Then Throw New Exception("Not enough values supplied")
-            Dim theNin As Wrestler = New Wrestler(parts(0), parts(1))
-            theNin.Weight = parts(2)
-            theNin.Birthday = parts(3)
-            theNin.Experience = CInt(parts(4))
-            theNin.Skill = CInt(parts(5))
-            If theNin.Weight < 10 Or theNin.Weight > 400 Then Throw New Exception("Invalid Weight value: " + parts(2))
-            If theNin.Age < 3 Or theNin.Age > 25 Then Throw New Exception("Invalid Birthday: " + parts(3))
-            If theNin.Experience < 0 Or theNin.Experience > 10 Then Throw New Exception("Invalid Experience value: " + parts(4))
-            If theNin.Skill < 0 Or theNin.Skill > 5 Then Throw New Exception("Invalid Skill value: " + parts(5))
-            AddMember(theNin)
+            Dim newWrestler As Wrestler = New Wrestler(parts(0), parts(1))
+            newWrestler.Weight = parts(2)
+            newWrestler.Birthday = parts(3)
+            newWrestler.Experience = CInt(parts(4))
+            newWrestler.Skill = CInt(parts(5))
+            If newWrestler.Weight < 10 Or newWrestler.Weight > 400 Then Throw New Exception("Invalid Weight value: " + parts(2))
+            If newWrestler.Age < 3 Or newWrestler.Age > 25 Then Throw New Exception("Invalid Birthday: " + parts(3))
+            If newWrestler.Experience < 0 Or newWrestler.Experience > 10 Then Throw New Exception("Invalid Experience value: " + parts(4))
+            If newWrestler.Skill < 0 Or newWrestler.Skill > 5 Then Throw New Exception("Invalid Skill value: " + parts(5))
+            AddMember(newWrestler)
         Catch ex As Exception
             ' Any failure, including a bad conversion, is rethrown with the whole row, as in 'Ann,
             ' Lee, 70, x, 2, 3, ' followed by the original message.
@@ -186,20 +186,20 @@ Class Team
 
     Public Sub WriteRoster()
         Dim textline As String
-        Dim theNinja As Wrestler
+        Dim member As Wrestler
         Try
             ' Overwrites the file, writing the fields in the order Import reads them. The birthday
             ' is written as a short date in the current culture.
-            Using reader As New IO.StreamWriter(TeamFileName)
-                For Each theNinja In m_members
-                    textline = "" + ControlChars.Quote + theNinja.FirstName + ControlChars.Quote + "," + _
-                        ControlChars.Quote + theNinja.LastName + ControlChars.Quote + "," + _
-                        theNinja.Weight.ToString + "," + _
-                        theNinja.Birthday.ToShortDateString + "," + _
-                        theNinja.Experience.ToString + "," + _
-                        theNinja.Skill.ToString
-                    reader.Write(textline)
-                    reader.WriteLine()  ' write the newline
+            Using writer As New IO.StreamWriter(TeamFileName)
+                For Each member In m_members
+                    textline = "" + ControlChars.Quote + member.FirstName + ControlChars.Quote + "," + _
+                        ControlChars.Quote + member.LastName + ControlChars.Quote + "," + _
+                        member.Weight.ToString + "," + _
+                        member.Birthday.ToShortDateString + "," + _
+                        member.Experience.ToString + "," + _
+                        member.Skill.ToString
+                    writer.Write(textline)
+                    writer.WriteLine()  ' write the newline
                 Next
             End Using
         Catch ex As Exception

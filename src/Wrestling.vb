@@ -8,7 +8,7 @@ Friend Module Wrestling
 
     Public teams As New List(Of Team)
     ''' <summary>
-    ''' A VB upper bound of MAX_MATS gives 10 slots, 0 to 9. RecallMeetXML fills meetMats from these
+    ''' A VB upper bound of MAX_MATS gives 10 slots, 0 to 9. RecallMeetXML fills MeetMats from these
     ''' slots in file order.
     ''' </summary>
     Public AllMats(MAX_MATS) As WMat
@@ -83,7 +83,7 @@ Friend Module Wrestling
         '   We need to remove the matches that are least optimum -- basically leaving every person with about minNumBouts
 
         Dim theBout As Bout
-        Dim num1 As Object, num2 As Int16
+        Dim moreBouts, fewerBouts As Int16
         Dim boutIndex As Integer
 
         ' First - remove bouts where both guys are past the permitted number of bouts
@@ -92,15 +92,15 @@ Friend Module Wrestling
             While boutIndex < theMat.Count
                 theBout = theMat.GetBout(boutIndex)
                 If theBout.Wrestler1.NumberOfBouts > theBout.Wrestler2.NumberOfBouts Then
-                    num1 = theBout.Wrestler1.NumberOfBouts
-                    num2 = theBout.Wrestler2.NumberOfBouts
+                    moreBouts = theBout.Wrestler1.NumberOfBouts
+                    fewerBouts = theBout.Wrestler2.NumberOfBouts
                 Else
-                    num1 = theBout.Wrestler2.NumberOfBouts
-                    num2 = theBout.Wrestler1.NumberOfBouts
+                    moreBouts = theBout.Wrestler2.NumberOfBouts
+                    fewerBouts = theBout.Wrestler1.NumberOfBouts
                 End If
                 ' Counts 3 and 2 are removed. Counts 3 and 1 are kept so the lighter-booked
                 ' wrestler keeps a bout, and 2 and 2 are kept.
-                If num2 > 2 Or (num1 > 2 And num2 > 1) Then
+                If fewerBouts > 2 Or (moreBouts > 2 And fewerBouts > 1) Then
                     theBout.Remove()
                 Else
                     boutIndex += 1
@@ -138,18 +138,18 @@ Friend Module Wrestling
 
     Public Sub SerializeMeetFile()
         ' Teams are written before mats, the same order RecallMeetXML reads them back.
-        Dim thechild As Xml.Linq.XElement = <Meet Version=<%= PairingsVersionNumber %>>
-                                            </Meet>
+        Dim meetElement As Xml.Linq.XElement = <Meet Version=<%= PairingsVersionNumber %>>
+                                               </Meet>
         For Each theTeam As Team In teams
-            theTeam.AddXML(thechild)
+            theTeam.AddXML(meetElement)
         Next
 
         For Each theMat As WMat In MeetMats
-            theMat.AddXML(thechild)
+            theMat.AddXML(meetElement)
 
         Next
 
-        thechild.Save(MeetFullFileName)
+        meetElement.Save(MeetFullFileName)
     End Sub
 
     Public Sub SaveAllMeetFiles(ByRef writeExcel As Boolean)
@@ -157,7 +157,7 @@ Friend Module Wrestling
         ' Set up 
         '   default dir
         '   make sure the xsl for pairings is in that dir
-        Dim sFile As String
+        Dim baseName As String
 
         ' Saved before any file is written, so a failed write still updates LastMatchName.
         My.Settings.LastMatchName = MeetFullFileName
@@ -182,13 +182,13 @@ Friend Module Wrestling
         SerializeMeetFile()
 
         ' Get name without .wrs 
-        sFile = Replace(MeetFullFileName, ".wrs", "")
+        baseName = Replace(MeetFullFileName, ".wrs", "")
 
         ' Write excel version of the meet
-        MeetXMLWriter.WriteMeetAsExcelXML(sFile + ".excel.xml")
+        MeetXMLWriter.WriteMeetAsExcelXML(baseName + ".excel.xml")
 
         ' Write web version of the meet
-        WebXMLWriter.WriteMeetAsXML(sFile + ".web.xml", Replace(fi.Name, ".wrs", ""))
+        WebXMLWriter.WriteMeetAsXML(baseName + ".web.xml", Replace(fi.Name, ".wrs", ""))
     End Sub
 
     ''' <summary>
@@ -215,15 +215,15 @@ Friend Module Wrestling
 
             matCount = 0
             For Each el In meetXML.Elements("Mat")
-                ' Indexing meetMats from 0 assumes it was empty before this call. More than 10 Mat
+                ' Indexing MeetMats from 0 assumes it was empty before this call. More than 10 Mat
                 ' elements overrun AllMats.
-                meetMats.Add(AllMats(matCount))
+                MeetMats.Add(AllMats(matCount))
                 matCount += 1
             Next
 
             matCount = 0
             For Each el In meetXML.Elements("Mat")
-                meetMats(matCount).ReadFromXML(el)
+                MeetMats(matCount).ReadFromXML(el)
                 matCount += 1
             Next
             RecallMeetXML = False
@@ -257,35 +257,35 @@ Friend Module Wrestling
     ''' Loops until the roster has members or the user cancels. On cancel, teams is left untouched.
     ''' </summary>
     Public Function GetHomeTeam(ByRef useCurrent As Boolean) As Boolean
-        Dim RootObj As New Team
-        Dim TeamForm As TeamForm
+        Dim homeTeam As New Team
+        Dim homeTeamForm As TeamForm
 
-        RootObj.TeamFileName = My.Settings.HomeTeamFileName
-        RootObj.TeamName = My.Settings.HomeTeamName
-        RootObj.TeamSymbol = My.Settings.HomeTeamSymbol
-        RootObj.TeamColor = My.Settings.HomeTeamColor
+        homeTeam.TeamFileName = My.Settings.HomeTeamFileName
+        homeTeam.TeamName = My.Settings.HomeTeamName
+        homeTeam.TeamSymbol = My.Settings.HomeTeamSymbol
+        homeTeam.TeamColor = My.Settings.HomeTeamColor
         ' Mono saves a colour left at its default as an empty value, which reads back as Empty.
-        If RootObj.TeamColor.IsEmpty Then RootObj.TeamColor = Color.FromName(My.Settings.Properties("HomeTeamColor").DefaultValue)
+        If homeTeam.TeamColor.IsEmpty Then homeTeam.TeamColor = Color.FromName(My.Settings.Properties("HomeTeamColor").DefaultValue)
 
         While True
 
-            If RootObj.TeamFileName = "" Or Not useCurrent Then
-                TeamForm = New TeamForm
-                TeamForm.Setup("Information for Home Team", RootObj)
-                If TeamForm.ShowDialog = Windows.Forms.DialogResult.Cancel Then
-                    TeamForm.Dispose()
+            If homeTeam.TeamFileName = "" Or Not useCurrent Then
+                homeTeamForm = New TeamForm
+                homeTeamForm.Setup("Information for Home Team", homeTeam)
+                If homeTeamForm.ShowDialog = Windows.Forms.DialogResult.Cancel Then
+                    homeTeamForm.Dispose()
                     Return False
                 End If
-                TeamForm.Dispose()
+                homeTeamForm.Dispose()
                 ' The settings are only assigned here, not saved.
-                My.Settings.HomeTeamFileName = RootObj.TeamFileName
-                My.Settings.HomeTeamName = RootObj.TeamName
-                My.Settings.HomeTeamSymbol = RootObj.TeamSymbol
-                My.Settings.HomeTeamColor = RootObj.TeamColor
+                My.Settings.HomeTeamFileName = homeTeam.TeamFileName
+                My.Settings.HomeTeamName = homeTeam.TeamName
+                My.Settings.HomeTeamSymbol = homeTeam.TeamSymbol
+                My.Settings.HomeTeamColor = homeTeam.TeamColor
 
             End If
-            RootObj.ImportRoster()
-            If RootObj.HasMembers Then
+            homeTeam.ImportRoster()
+            If homeTeam.HasMembers Then
                 Exit While
             Else
                 ' After an empty roster the dialog is forced, and the caller's variable is changed
@@ -295,7 +295,7 @@ Friend Module Wrestling
         End While
 
         teams.Clear()
-        teams.Add(RootObj)
+        teams.Add(homeTeam)
         Return True
     End Function
 
@@ -330,18 +330,18 @@ Friend Module Wrestling
     ''' Cancel or an empty roster adds nothing.
     ''' </summary>
     Public Sub GetNewVisitingTeam()
-        Dim TeamObj As New Team
-        Dim TeamForm As New TeamForm
+        Dim visitingTeam As New Team
+        Dim visitingTeamForm As New TeamForm
 
 
-        TeamObj.TeamColor = Color.Red             'Set initial color
-        TeamForm.Setup("Specify Visiting Team", TeamObj)
-        If DialogResult.Cancel = TeamForm.ShowDialog Then
+        visitingTeam.TeamColor = Color.Red             'Set initial color
+        visitingTeamForm.Setup("Specify Visiting Team", visitingTeam)
+        If DialogResult.Cancel = visitingTeamForm.ShowDialog Then
             Return
         End If
-        TeamObj.ImportRoster()
-        If TeamObj.HasMembers Then
-            teams.Add(TeamObj)
+        visitingTeam.ImportRoster()
+        If visitingTeam.HasMembers Then
+            teams.Add(visitingTeam)
         End If
     End Sub
 
