@@ -113,30 +113,28 @@ Friend Class Bout
     End Function
     Public Function FindMat() As WMat
         Dim best As WMat = Nothing
-        Dim bNum As Int16 = 1000
-        Dim leastBusy As WMat = Nothing
-        Dim waitTime As Double = 1000.0
+        Dim fewestBouts As Int16 = 1000
+        Dim smallestMiss As Double = 1000.0
         Dim leastIndex = 0
         ' Picks the mat with the fewest bouts among mats that can hold this bout. If none can, it
-        ' falls back to the mat with the smallest fits value. If no fits value is under 1000, it
+        ' falls back to the mat it misses by the least. If no miss is under 1000, it
         ' falls back to the first mat.
         For Each M In Wrestling.MeetMats
-            Dim fits As Double
-            If M.CanHold(Me, fits) Then
-                Dim hay As Int16 = M.Count
-                If hay < bNum Then
+            Dim missedBy As Double
+            If M.CanHold(Me, missedBy) Then
+                Dim boutCount As Int16 = M.Count
+                If boutCount < fewestBouts Then
                     best = M
-                    bNum = hay
+                    fewestBouts = boutCount
                 End If
-            ElseIf (fits < waitTime) Then
-                waitTime = fits
+            ElseIf (missedBy < smallestMiss) Then
+                smallestMiss = missedBy
                 ' MatNumber is 1-based, so mat 3 maps to MeetMats(2).
                 leastIndex = M.MatNumber - 1
             End If
         Next
         If best Is Nothing Then best = Wrestling.MeetMats(leastIndex)
-        leastBusy = best
-        Return leastBusy
+        Return best
     End Function
     Public Sub AddXML(ByVal root As System.Xml.Linq.XElement)
         Dim bout = <Bout DefaultMat=<%= m_defaultMat.MatNumber %>
