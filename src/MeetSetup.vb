@@ -112,8 +112,7 @@ Public Class MeetSetup
         End If
 
         Try
-            Dim dowarn As Boolean = False
-            SaveAllMeetFiles(dowarn)
+            SaveAllMeetFiles(False)
             ClearDirty()
         Catch ex As Exception
             ' The flag stays set when saving fails. That keeps Done from closing and makes
@@ -297,7 +296,7 @@ Public Class MeetSetup
     End Sub
 
     Private Sub fillInRow(ByRef row As DataGridViewRow, ByVal matchNum As Integer)
-        Static boldFont As New Font(DefaultFont.Name, DefaultFont.Size, FontStyle.Italic, GraphicsUnit.Point, CType(0, Byte))
+        Static italicFont As New Font(DefaultFont.Name, DefaultFont.Size, FontStyle.Italic, GraphicsUnit.Point, CType(0, Byte))
         Dim icol As Integer = 0
         For Each m As WMat In MeetMats
             Dim b As Bout = m.GetBout(matchNum)
@@ -306,14 +305,14 @@ Public Class MeetSetup
                 Dim w2 As Wrestler = b.Wrestler2
                 ' BoutOverlaps packs two flags into one number. 2 marks wrestler 2 as
                 ' double-booked and 1 marks wrestler 1, so 3 means both and 0 means neither.
-                Dim rep As Integer = BoutOverlaps(b, matchNum)
+                Dim overlapFlags As Integer = BoutOverlaps(b, matchNum)
                 Dim dblbooked1 As Boolean = False
                 Dim dblbooked2 As Boolean = False
-                If rep >= 2 Then
+                If overlapFlags >= 2 Then
                     dblbooked2 = True
-                    rep = rep - 2
+                    overlapFlags = overlapFlags - 2
                 End If
-                If rep = 1 Then
+                If overlapFlags = 1 Then
                     dblbooked1 = True
                 End If
 
@@ -330,7 +329,7 @@ Public Class MeetSetup
                 End If
                 ' The italic font built above marks wrestlers with exactly one bout.
                 If UseItalicsCheckbox.Checked And w1.NumberOfBouts = 1 Then
-                    c.Style.Font = boldFont
+                    c.Style.Font = italicFont
                 End If
 
                 c = row.Cells(icol + 2)
@@ -342,7 +341,7 @@ Public Class MeetSetup
                     c.Style.BackColor = w2.BackgroundColor
                 End If
                 If UseItalicsCheckbox.Checked And w2.NumberOfBouts = 1 Then
-                    c.Style.Font = boldFont
+                    c.Style.Font = italicFont
                 End If
 
             End If
@@ -407,7 +406,7 @@ Public Class MeetSetup
     Private Sub teamTabs_SelectedIndexChanged(ByVal eventSender As System.Object, _
                                               ByVal eventArgs As System.EventArgs) _
                                               Handles teamTabs.SelectedIndexChanged
-        m_currentTeam = CType(teams(teamTabs.SelectedIndex), Team)
+        m_currentTeam = teams(teamTabs.SelectedIndex)
         LoadGrid()
     End Sub
 
@@ -561,11 +560,7 @@ Public Class MeetSetup
         ' The bout leaves its current mat before insertion, so a drop on the same mat reorders it.
         fromBout.OnMat.RemoveBout(fromBout)
 
-        ' The position passes through a Short for AddBout, and whatever AddBout leaves there is
-        ' copied back to matchnum.
-        Dim s As Short = matchnum
-        toMat.AddBout(fromBout, s)
-        matchnum = s
+        toMat.AddBout(fromBout, matchnum)
         IsDirty = True
     End Sub
 
@@ -613,13 +608,13 @@ Public Class MeetSetup
         ' rather than disposing here keeps Mono from failing on the menu that is still open.
         Me.Hide()
 
-        Dim unratedBouts = New List(Of Bout)
+        Dim unplacedBouts = New List(Of Bout)
 
         For Each m In MeetMats
             For Each b As Bout In m.Bouts
                 b.DefaultMat = Nothing
                 b.OnMat = Nothing
-                unratedBouts.Add(b)
+                unplacedBouts.Add(b)
             Next
             m.Bouts.Clear()
         Next
@@ -627,7 +622,7 @@ Public Class MeetSetup
 
         NewMeetForm.ShowDialog()
 
-        For Each b As Bout In unratedBouts
+        For Each b As Bout In unplacedBouts
             ' Bouts missing either wrestler are left off every mat.
             If b.Wrestler1 IsNot Nothing And b.Wrestler2 IsNot Nothing Then
                 b.AssignNewMat()
@@ -635,8 +630,8 @@ Public Class MeetSetup
         Next
 
         ' A fresh form is needed because this one was closed above.
-        Dim New_MeetSetup As New MeetSetup
-        New_MeetSetup.ShowDialog()
+        Dim newMeetSetup As New MeetSetup
+        newMeetSetup.ShowDialog()
 
 
     End Sub
