@@ -14,67 +14,66 @@ Friend Class MainForm
     End Sub
 
     Private Sub MainForm_Load(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles MyBase.Load
-        Dim tempColor(9) As Color
+        Dim defaultColor(MAX_MATS) As Color
 
         minNumBouts = 1
-        tempColor(0) = Color.DarkSeaGreen
-        tempColor(1) = Color.Tomato
-        tempColor(2) = Color.LightSkyBlue
-        tempColor(3) = Color.Goldenrod
-        tempColor(4) = Color.MediumAquamarine
-        tempColor(5) = Color.DarkOrange
-        tempColor(6) = Color.MediumOrchid
-        tempColor(7) = Color.ForestGreen
-        tempColor(8) = Color.LightSalmon
-        tempColor(9) = Color.MediumSpringGreen
+        defaultColor(0) = Color.DarkSeaGreen
+        defaultColor(1) = Color.Tomato
+        defaultColor(2) = Color.LightSkyBlue
+        defaultColor(3) = Color.Goldenrod
+        defaultColor(4) = Color.MediumAquamarine
+        defaultColor(5) = Color.DarkOrange
+        defaultColor(6) = Color.MediumOrchid
+        defaultColor(7) = Color.ForestGreen
+        defaultColor(8) = Color.LightSalmon
+        defaultColor(9) = Color.MediumSpringGreen
 
         My.Settings.Reload()
         SetupOutputDir()
 
-        Dim t1(9) As Double
-        Dim t2(9) As Double
+        Dim defaultMinExp(MAX_MATS) As Double
+        Dim defaultMaxExp(MAX_MATS) As Double
 
-        Dim t3(9) As Double
-        ' Default mat limits, read by index: t1 is minimum experience, t2 maximum experience, t3
-        ' minimum age, t4 maximum age. Mat 2 takes experience 1 to 2 and ages 8.5 to 10.5; mats 5
-        ' to 10 take experience 0 to 10 and ages 0 to 100.
-        t1 = {0, 1, 2, 4, 0, 0, 0, 0, 0, 0}
-        t2 = {0, 2, 4, 10, 10, 10, 10, 10, 10, 10}
-        t3 = {0, 8.5, 10.5, 12.5, 0, 0, 0, 0, 0, 0}
+        Dim defaultMinAge(MAX_MATS) As Double
+        ' Default mat limits, read by index. Mat 2 takes experience 1 to 2 and ages 8.5 to 10.5;
+        ' mats 5 to 10 take experience 0 to 10 and ages 0 to 100.
+        defaultMinExp = {0, 1, 2, 4, 0, 0, 0, 0, 0, 0}
+        defaultMaxExp = {0, 2, 4, 10, 10, 10, 10, 10, 10, 10}
+        defaultMinAge = {0, 8.5, 10.5, 12.5, 0, 0, 0, 0, 0, 0}
 
-        Dim t4(9) As Double
+        Dim defaultMaxAge(MAX_MATS) As Double
 
-        t4 = {8.5, 10.5, 12.5, 100, 100, 100, 100, 100, 100, 100}
+        defaultMaxAge = {8.5, 10.5, 12.5, 100, 100, 100, 100, 100, 100, 100}
         Dim i As Short
 
         ' Mats are numbered 1 to 10 while AllMats uses 0 to 9. Each limit falls back to its own
         ' default, and any saved setting must hold at least ten entries.
-        For i = 0 To 9
+        For i = 0 To MAX_MATS
             AllMats(i) = New WMat(i + 1)
             If Not My.Settings.mat_color Is Nothing Then _
                 AllMats(i).Color = Color.FromArgb(CInt(My.Settings.mat_color(i))) _
-                    Else AllMats(i).Color = tempColor(i)
+                    Else AllMats(i).Color = defaultColor(i)
             If Not My.Settings.mat_maxExp Is Nothing Then _
                 AllMats(i).MaxExperience = CDbl(My.Settings.mat_maxExp(i)) _
-                    Else AllMats(i).MaxExperience = t2(i)
+                    Else AllMats(i).MaxExperience = defaultMaxExp(i)
             If Not My.Settings.mat_minExp Is Nothing Then _
                 AllMats(i).MinExperience = CDbl(My.Settings.mat_minExp(i)) _
-                    Else AllMats(i).MinExperience = t1(i)
+                    Else AllMats(i).MinExperience = defaultMinExp(i)
 
             If Not My.Settings.mat_maxAge Is Nothing Then _
                 AllMats(i).MaxAge = CDbl(My.Settings.mat_maxAge(i)) _
-                    Else AllMats(i).MaxAge = t4(i)
+                    Else AllMats(i).MaxAge = defaultMaxAge(i)
             If Not My.Settings.mat_minAge Is Nothing Then _
                 AllMats(i).MinAge = CDbl(My.Settings.mat_minAge(i)) _
-                    Else AllMats(i).MinAge = t3(i)
+                    Else AllMats(i).MinAge = defaultMinAge(i)
         Next
         OrgName.Text = My.Settings.HomeTeamName
 
         ' A missing or unreadable logo file leaves the designer image in place.
         Try
-            Dim t5 As Image
-            t5 = Image.FromFile(My.Settings.TeamLogo)
-            If Not t5 Is Nothing Then Logo.Image = t5
+            Dim savedLogo As Image
+            savedLogo = Image.FromFile(My.Settings.TeamLogo)
+            If Not savedLogo Is Nothing Then Logo.Image = savedLogo
 
         Catch ex As Exception
         End Try

@@ -37,7 +37,7 @@ Friend Class SetupForm
         My.Settings.mat_minExp = New Collections.Specialized.StringCollection
         My.Settings.mat_maxAge = New Collections.Specialized.StringCollection
         My.Settings.mat_minAge = New Collections.Specialized.StringCollection
-        For idx As Integer = 0 To 9
+        For idx As Integer = 0 To MAX_MATS
             ' Each colour is stored as its ARGB integer text.
             My.Settings.mat_color.Add(AllMats(idx).Color.ToArgb().ToString())
             My.Settings.mat_maxExp.Add(AllMats(idx).MaxExperience.ToString())
@@ -85,8 +85,7 @@ UI_ErrorHandler:
     End Sub
 
     Private Sub SetHomeTeam_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles SetHomeTeam.Click
-        Dim cancel_pressed As Boolean = False
-        GetHomeTeam(cancel_pressed)
+        GetHomeTeam(False)
     End Sub
 
     Private Sub Browse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Browse.Click
@@ -120,7 +119,7 @@ UI_ErrorHandler:
         End If
     End Sub
 
-    Private Sub XlsBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XslBrowse.Click
+    Private Sub XslBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XslBrowse.Click
         Dim fd As New OpenFileDialog
         Dim ret As DialogResult
 
