@@ -51,7 +51,7 @@ Friend Class NewMeetForm
                 .Rows(indx).DefaultCellStyle.ForeColor = teams.Item(indx).TeamColor
             Next indx
             'If the current row index is in the list, set it as new current row
-            If currentRowIndx >= 0 And currentRowIndx <= CInt(GetNumTeams()) - 1 Then
+            If currentRowIndx >= 0 And currentRowIndx <= GetNumTeams() - 1 Then
                 .CurrentCell = .Item(0, currentRowIndx)
             End If
         End With
@@ -103,7 +103,7 @@ Friend Class NewMeetForm
 
 		' Only 1 to 3 matches per wrestler are accepted.
 		If newNum > 0 And newNum < 4 Then
-			minNumBouts = CShort(newNum)
+			minNumBouts = newNum
 		End If
 ' Reached on both the error and the normal path, so the box always ends up showing the value
 ' actually kept; text like "abc" or "5" reverts to the previous count.
@@ -115,17 +115,15 @@ errorHandler:
 
 	Private Sub numMats_Validating(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles numMats.Validating
 		Dim Cancel As Boolean = eventArgs.Cancel
-		Dim validatingStr As String
 		Dim newNum As Integer
 		
 		'set number of mats
 		'Handle error if invalid entry - leave unchanged
 		Try
-			validatingStr = numMats.Text
-			newNum = CInt(validatingStr)
+			newNum = CInt(numMats.Text)
 
-            If CInt(newNum) > 0 And CInt(newNum) <= 10 Then
-                m_numOfMats = CInt(newNum)
+            If newNum > 0 And newNum <= 10 Then
+                m_numOfMats = newNum
             End If
 		Catch ex As Exception
 			Cancel = True
@@ -171,16 +169,16 @@ errorHandler:
     End Sub
 
 	Private Sub FolderBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FolderBrowse.Click
-		Dim OKPressed As DialogResult
+		Dim browseResult As DialogResult
 		Dim fb As New FolderBrowserDialog
 		Dim folderName As String
 
 		fb.Description = "Select the folder to save meet files"
         fb.SelectedPath = My.Settings.OutputDir
 
-		OKPressed = fb.ShowDialog
+		browseResult = fb.ShowDialog
 
-		If OKPressed = Windows.Forms.DialogResult.OK Then
+		If browseResult = Windows.Forms.DialogResult.OK Then
 			folderName = fb.SelectedPath
 			
 			'Save the path to the settings file, and display in parameter box
@@ -203,14 +201,14 @@ errorHandler:
 
 	Private Sub RemoveTeam_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveTeamButton.Click
 		Dim theTeam As Team
-		Dim vrsr As Wrestler
+		Dim member As Wrestler
 		'remove all matches for each member of the team
 		If MsgBox("Do you really want to remove team '" & teams.Item(AttendingGrid.CurrentRow.Index).TeamName & "' from the meet?", MsgBoxStyle.YesNo, "Remove team?") = MsgBoxResult.Yes Then
 
 			theTeam = teams.Item(AttendingGrid.CurrentRow.Index)
-			For Each vrsr In theTeam.Members
-				vrsr.RemoveAllMatches()
-			Next vrsr
+			For Each member In theTeam.Members
+				member.RemoveAllMatches()
+			Next member
 
 			'remove the team from the list of visiting teams
             teams.Remove(teams.Item(AttendingGrid.CurrentRow.Index))
