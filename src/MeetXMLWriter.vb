@@ -188,7 +188,7 @@ Public Class MeetXMLWriter
                                    xmlns:ss="urn:schemas-microsoft-com:office:spreadsheet"
                                    xmlns:x="urn:schemas-microsoft-com:office:excel"
                                    xmlns="urn:schemas-microsoft-com:office:spreadsheet"></Workbook>
-        Dim Parent As XElement = <Styles xmlns:x="urn:schemas-microsoft-com:office:excel"
+        Dim Styles As XElement = <Styles xmlns:x="urn:schemas-microsoft-com:office:excel"
                                      xmlns:ss="urn:schemas-microsoft-com:office:spreadsheet"
                                      xmlns="urn:schemas-microsoft-com:office:spreadsheet">
                                      <Style ss:ID="Default" ss:Name="Normal">
@@ -231,11 +231,11 @@ Public Class MeetXMLWriter
                         <Font ss:FontName="Calibri" x:Family="Swiss" ss:Size="11"
                             ss:Color=<%= System.Drawing.ColorTranslator.ToHtml(tm.TeamColor) %>/>
                     </Style>
-            Parent.Add(BoldStyle)
-            Parent.Add(Style)
+            Styles.Add(BoldStyle)
+            Styles.Add(Style)
         Next
         ' Styles is added to the root before any worksheet, so it comes ahead of them in the file.
-        Doc.Root.Add(Parent)
+        Doc.Root.Add(Styles)
         ' Team sheets are added first and mat sheets after, so they appear in that order in the
         ' workbook.
         For Each tm As Team In teams

@@ -16,8 +16,8 @@ Public Class WebXMLWriter
     End Class
 
     Private Shared Sub AddTeamTable(ByVal team As Team, ByVal doc As XDocument)
-        Dim tourn As XElement
-        tourn = _
+        Dim teamElement As XElement
+        teamElement = _
             <Team Name=<%= team.TeamName %> Symbol=<%= team.TeamSymbol %> Color=<%= ColorTranslator.ToHtml(team.TeamColor) %>>
                 <%= "" %>
             </Team>
@@ -35,7 +35,6 @@ Public Class WebXMLWriter
         For Each w2 In Namelist
             ' Only attending wrestlers are listed.
             If w2.Attending Then
-                tourn.Add()
                 Dim member As XElement
                 member = _
                 <Member FirstName=<%= w2.FirstName %> LastName=<%= w2.LastName %> Age=<%= w2.Age %> Weight=<%= w2.Weight %> Skill=<%= w2.Skill %> Experience=<%= w2.Experience %>>
@@ -47,18 +46,17 @@ Public Class WebXMLWriter
                     bouts.Add(b)
                 Next
                 bouts.Sort(New boutnumcompare)
-                Dim opp As Wrestler, xbout As Bout
+                Dim opp As Wrestler
                 For Each b2 In bouts
                     opp = b2.OtherGuy(w2)
-                    xbout = Nothing
                     Dim xboutElement As XElement = _
         <Bout Number=<%= b2.BoutNumber %> OppTeam=<%= opp.MyTeam.TeamSymbol %> Opponent=<%= opp.BriefName %>></Bout>
                     member.Add(xboutElement)
                 Next
-                tourn.Add(member)
+                teamElement.Add(member)
             End If
         Next
-        doc.Root.Add(tourn)
+        doc.Root.Add(teamElement)
     End Sub
 
     Private Class boutnumcompare
@@ -73,23 +71,23 @@ Public Class WebXMLWriter
     End Class
 
     Private Shared Sub AddMatTable(ByVal mat As WMat, ByVal doc As XDocument)
-        Dim tourn As XElement
-        tourn = _
+        Dim matElement As XElement
+        matElement = _
         <Mat Name=<%= mat.MatName %>>
             <%= "" %>
         </Mat>
         For Each b In mat.Bouts
-            tourn.Add(
+            matElement.Add(
         <MatBout Number=<%= b.BoutNumber %>>
             <Wrestler1 Team=<%= b.Wrestler1.MyTeam.TeamSymbol %> Name=<%= b.Wrestler1.FullName %>/>
             <Wrestler2 Team=<%= b.Wrestler2.MyTeam.TeamSymbol %> Name=<%= b.Wrestler2.FullName %>/>
         </MatBout>)
         Next
-        doc.Root.Add(tourn)
+        doc.Root.Add(matElement)
     End Sub
 
     Public Shared Sub WriteMeetAsXML(ByVal filename As String, ByVal meetname As String)
-        ' Complete tournament resutls in one file
+        ' Complete tournament results in one file
 
         Dim doc As XDocument = <?xml version="1.0"?>
                                <?xml-stylesheet type="text/xsl" href="pairings.xsl"?>
