@@ -32,7 +32,7 @@ Partial Class EditRosterForm
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.done = New System.Windows.Forms.Button()
         Me.saveRoster = New System.Windows.Forms.Button()
-        Me.ErrorOutt = New System.Windows.Forms.Label()
+        Me.ErrorOut = New System.Windows.Forms.Label()
         Me.AddNewWrestler = New System.Windows.Forms.Button()
         Me.TeamRosterGrid = New System.Windows.Forms.DataGridView()
         Me.Attending = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -89,15 +89,15 @@ Partial Class EditRosterForm
         Me.saveRoster.Text = "Save Roster File"
         Me.saveRoster.UseVisualStyleBackColor = True
         '
-        'ErrorOutt
+        'ErrorOut
         '
-        Me.ErrorOutt.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.ErrorOutt.ForeColor = System.Drawing.Color.Red
-        Me.ErrorOutt.Location = New System.Drawing.Point(33, 556)
-        Me.ErrorOutt.Name = "ErrorOutt"
-        Me.ErrorOutt.Size = New System.Drawing.Size(289, 44)
-        Me.ErrorOutt.TabIndex = 26
-        Me.ErrorOutt.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.ErrorOut.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.ErrorOut.ForeColor = System.Drawing.Color.Red
+        Me.ErrorOut.Location = New System.Drawing.Point(33, 556)
+        Me.ErrorOut.Name = "ErrorOut"
+        Me.ErrorOut.Size = New System.Drawing.Size(289, 44)
+        Me.ErrorOut.TabIndex = 26
+        Me.ErrorOut.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'AddNewWrestler
         '
@@ -307,7 +307,7 @@ Partial Class EditRosterForm
         Me.Controls.Add(Me.done)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.ErrorOutt)
+        Me.Controls.Add(Me.ErrorOut)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.TeamFileLabel)
         Me.Controls.Add(Me.Browse)
@@ -346,7 +346,7 @@ Partial Class EditRosterForm
     Friend WithEvents LeaveEarlyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ArriveLateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PermanentlyRemoveFromRosterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ErrorOutt As System.Windows.Forms.Label
+    Friend WithEvents ErrorOut As System.Windows.Forms.Label
     Friend WithEvents Attending As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Last As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents First As System.Windows.Forms.DataGridViewTextBoxColumn

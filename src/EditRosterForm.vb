@@ -18,7 +18,7 @@ Friend Class EditRosterForm
     Wrestler
   End Enum
   Private m_team As Team
-  Private m_stFont As Font = New Font(Me.DefaultFont.Name, Me.DefaultFont.Size, FontStyle.Strikeout, GraphicsUnit.Point, CType(0, Byte))
+  Private m_strikeoutFont As Font = New Font(DefaultFont.Name, DefaultFont.Size, FontStyle.Strikeout, GraphicsUnit.Point, CType(0, Byte))
   Private m_notThereColor As Color = Color.FromArgb(&HFF808080)
   Private Property inteam As Object
   Sub setupRow(ByRef w As Wrestler)
@@ -43,7 +43,7 @@ Friend Class EditRosterForm
     Me.TeamLabel.Text = Me.m_team.TeamName
     Me.TeamFileLabel.Text = Me.m_team.TeamFileName
     Me.TeamSymbolLabel.Text = Me.m_team.TeamSymbol
-    Me.ErrorOutt.Text = ""
+    Me.ErrorOut.Text = ""
     ' Clears the unsaved flag; callers that need Save enabled must set it after calling this.
     Me.saveRoster.Enabled = False
   End Sub
@@ -70,10 +70,10 @@ Friend Class EditRosterForm
     Dim w As Wrestler = GetWrestler(e.RowIndex)
     Dim nothere = Not w.Attending
     If nothere Then
-      e.CellStyle.Font = Me.m_stFont
+      e.CellStyle.Font = Me.m_strikeoutFont
       e.CellStyle.ForeColor = Me.m_notThereColor
     Else
-      e.CellStyle.Font = Me.DefaultFont
+      e.CellStyle.Font = DefaultFont
       e.CellStyle.ForeColor = Me.m_team.TeamColor
       If (e.ColumnIndex = WrestlerCol.FirstName) Or (e.ColumnIndex = WrestlerCol.LastName) Then
         e.CellStyle.BackColor = w.BackgroundColor
@@ -103,15 +103,15 @@ Friend Class EditRosterForm
         Case WrestlerCol.Skill
           w.Skill = CType(c.EditedFormattedValue, Integer)
       End Select
-      Me.ErrorOutt.Text = ""
+      Me.ErrorOut.Text = ""
     Catch ex As Exception
       e.Cancel = True
-      Me.ErrorOutt.Text = ex.Message
+      Me.ErrorOut.Text = ex.Message
     End Try
   End Sub
   Private Sub TeamRosterGrid_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles TeamRosterGrid.DataError
     ' Mono refuses a value of the wrong type here, before CellValidating runs.
-    Me.ErrorOutt.Text = e.Exception.Message
+    Me.ErrorOut.Text = e.Exception.Message
   End Sub
   Private Sub Browse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Browse.Click
     If MsgBox("Are you sure you want to change roster files? All current changes will be lost.", MsgBoxStyle.YesNo, "Are you sure?") = MsgBoxResult.Yes Then

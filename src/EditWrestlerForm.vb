@@ -75,7 +75,7 @@ Friend Class EditWrestlerForm
     ''' <summary>
     ''' The lists must be filled before OnLoaded sets SelectedIndex.
     ''' </summary>
-    Private Sub AddWrestlerForm_Load(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles MyBase.Load
+    Private Sub EditWrestlerForm_Load(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles MyBase.Load
         experience.Items.Add("0")
         experience.Items.Add("1")
         experience.Items.Add("2")

@@ -17,7 +17,7 @@ Partial Class TeamForm
 	End Sub
 	'Required by the Windows Form Designer
 	Private components As System.ComponentModel.IContainer
-	Public WithEvents TeamName As System.Windows.Forms.TextBox
+	Public WithEvents RosterFile As System.Windows.Forms.TextBox
 	Public WithEvents findFile As System.Windows.Forms.Button
 	Public WithEvents TeamColor As System.Windows.Forms.Button
 	Public WithEvents symbol As System.Windows.Forms.TextBox
@@ -33,7 +33,7 @@ Partial Class TeamForm
 	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(TeamForm))
-        Me.TeamName = New System.Windows.Forms.TextBox()
+        Me.RosterFile = New System.Windows.Forms.TextBox()
         Me.findFile = New System.Windows.Forms.Button()
         Me.TeamColor = New System.Windows.Forms.Button()
         Me.symbol = New System.Windows.Forms.TextBox()
@@ -47,20 +47,20 @@ Partial Class TeamForm
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.SuspendLayout()
         '
-        'TeamName
+        'RosterFile
         '
-        Me.TeamName.AcceptsReturn = True
-        Me.TeamName.BackColor = System.Drawing.SystemColors.Window
-        Me.TeamName.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me.TeamName.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TeamName.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.TeamName.Location = New System.Drawing.Point(161, 97)
-        Me.TeamName.Margin = New System.Windows.Forms.Padding(4)
-        Me.TeamName.MaxLength = 0
-        Me.TeamName.Name = "TeamName"
-        Me.TeamName.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.TeamName.Size = New System.Drawing.Size(456, 22)
-        Me.TeamName.TabIndex = 3
+        Me.RosterFile.AcceptsReturn = True
+        Me.RosterFile.BackColor = System.Drawing.SystemColors.Window
+        Me.RosterFile.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.RosterFile.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RosterFile.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.RosterFile.Location = New System.Drawing.Point(161, 97)
+        Me.RosterFile.Margin = New System.Windows.Forms.Padding(4)
+        Me.RosterFile.MaxLength = 0
+        Me.RosterFile.Name = "RosterFile"
+        Me.RosterFile.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.RosterFile.Size = New System.Drawing.Size(456, 22)
+        Me.RosterFile.TabIndex = 3
         '
         'findFile
         '
@@ -226,7 +226,7 @@ Partial Class TeamForm
         Me.CancelButton = Me.Cancel
         Me.ClientSize = New System.Drawing.Size(753, 207)
         Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.TeamName)
+        Me.Controls.Add(Me.RosterFile)
         Me.Controls.Add(Me.findFile)
         Me.Controls.Add(Me.TeamColor)
         Me.Controls.Add(Me.symbol)

@@ -25,7 +25,7 @@ Friend Class TeamForm
 		
 		Try 
 			If tf.ShowDialog = DialogResult.OK Then
-				TeamName.Text = tf.FileName
+				RosterFile.Text = tf.FileName
 			End If
 		catch ex AS Exception
 		End Try
@@ -35,13 +35,13 @@ Friend Class TeamForm
 	
 	''' <summary>
 	''' Must be called before the dialog is shown, since the click handlers read m_team. The
-	''' TeamName box holds the roster file path and LongName holds the name.
+	''' RosterFile box holds the roster file path and LongName holds the name.
 	''' </summary>
 	Public Sub Setup(byRef title As String , byRef team As Pairings.Team)
 		Text = title
 		m_team = team
 		TeamColor.BackColor = m_team.TeamColor
-		TeamName.Text = m_team.TeamFileName
+		RosterFile.Text = m_team.TeamFileName
 		LongName.Text = m_team.TeamName
 		symbol.Text = m_team.TeamSymbol
 		ok.Enabled = True
@@ -61,10 +61,10 @@ Friend Class TeamForm
 
     Private Sub ok_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ok.Click
         ' On a missing file the dialog stays open and m_team is not changed.
-        If Not File.Exists(TeamName.Text) Then
-            MsgBox("Team file " & TeamName.Text & " is not valid")
+        If Not File.Exists(RosterFile.Text) Then
+            MsgBox("Team file " & RosterFile.Text & " is not valid")
         Else
-            m_team.TeamFileName = TeamName.Text
+            m_team.TeamFileName = RosterFile.Text
             m_team.TeamName = LongName.Text
             m_team.TeamSymbol = symbol.Text
             m_team.TeamColor = TeamColor.BackColor

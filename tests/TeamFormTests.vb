@@ -4,9 +4,9 @@ Public Class TeamFormTests
         Using f As New TeamForm()
             f.Setup("Information for Home Team", NewTeam("HOM"))
             f.Show()
-            f.TeamName.Text = "typed.csv"
+            f.RosterFile.Text = "typed.csv"
             Assert.NotNull(CloseDialogOpenedBy(Sub() f.findFile.PerformClick()))
-            Assert.Equal("typed.csv", f.TeamName.Text)
+            Assert.Equal("typed.csv", f.RosterFile.Text)
         End Using
     End Sub
 End Class
