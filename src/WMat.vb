@@ -227,7 +227,7 @@ Class WMat
 
                     Exit While
                 End If
-                bn += -1
+                bn -= 1
             End While
             If Not improved Then
                 Exit For

@@ -4,8 +4,7 @@
 ''' </summary>
 Friend Class Wrestler
     ''' <summary>
-    ''' This is the allowed weight gap as a percent of the lighter weight. Birthday also divides by
-    ''' it, so changing it rescales ages too.
+    ''' This is the allowed weight gap as a percent of the lighter weight.
     ''' </summary>
     Private Const maxWeightPct As Double = 10.0
     Private m_firstName As String
@@ -93,7 +92,7 @@ Friend Class Wrestler
             m_age = DateDiff(DateInterval.Month, m_birthday, Now()) / 12.0
             ' This truncates to one decimal: 1091.67 rounds to 1092, \10 gives 109, and /10 gives
             ' 10.9.
-            m_age = (CLng(m_age * 100.0) \ 10.0) / maxWeightPct
+            m_age = (CLng(m_age * 100.0) \ 10.0) / 10.0
             ' Birthday and age are already stored when this throws.
             If Not ValidateAge(m_age) Then
                 Throw New Exception("Invalid Birthday")
@@ -196,7 +195,7 @@ Friend Class Wrestler
         Return (skill >= 0 And skill < 6)
     End Function
 
-    Public ReadOnly Property IsValidSkil() As Boolean
+    Public ReadOnly Property IsValidSkill() As Boolean
         Get
             Return ValidateSkill(m_skill)
         End Get
@@ -363,7 +362,7 @@ Friend Class Wrestler
 
         If enforceAge Then
             ' A gap exactly equal to AgeDiff is allowed.
-            If Math.Abs(m_Age - OtherGuy.m_Age) > My.Settings.AgeDiff Then
+            If Math.Abs(m_age - OtherGuy.m_age) > My.Settings.AgeDiff Then
                 Return False
             End If
         End If
@@ -422,18 +421,18 @@ Friend Class Wrestler
 
 
     Public Sub AddXML(ByVal root As Xml.Linq.XElement)
-        Dim thechild As Xml.Linq.XElement
+        Dim wrestlerElement As Xml.Linq.XElement
 
-        thechild = <Wrestler First=<%= Me.FirstName %> Last=<%= Me.LastName %> Weight=<%= Me.Weight %>
-                       Birthday=<%= Me.Birthday.ToShortDateString %>
-                       Exp=<%= Me.Experience %>
-                       Skill=<%= Me.Skill %>
-                       Attending=<%= Me.Attending %>
-                       Early=<%= Me.LeaveEarly %>
-                       Late=<%= Me.ArriveLate %>>
-                   </Wrestler>
+        wrestlerElement = <Wrestler First=<%= Me.FirstName %> Last=<%= Me.LastName %> Weight=<%= Me.Weight %>
+                              Birthday=<%= Me.Birthday.ToShortDateString %>
+                              Exp=<%= Me.Experience %>
+                              Skill=<%= Me.Skill %>
+                              Attending=<%= Me.Attending %>
+                              Early=<%= Me.LeaveEarly %>
+                              Late=<%= Me.ArriveLate %>>
+                          </Wrestler>
 
-        root.Add(thechild)
+        root.Add(wrestlerElement)
     End Sub
 
     ''' <summary>
