@@ -156,14 +156,15 @@ Class WMat
 
         missedBy = 0
 
-        ' Under the home team rule, once the home wrestler's first bout is on a mat, only that mat
-        ' can hold the bout and the ranges are not checked.
+        ' Under the home team rule, once one of the home wrestler's bouts is on a mat, only the mat
+        ' of the first such bout can hold the bout and the ranges are not checked.
         If My.Settings.HomeTeamMatRule Then
             Dim w As Wrestler = b.HomeWrestler
 
             If w IsNot Nothing Then
-                If w.NumberOfBouts() > 0 AndAlso w.Bouts(0).OnMat IsNot Nothing Then
-                    CanHold = (Me Is w.Bouts(0).OnMat)
+                Dim placed As Bout = w.Bouts.Find(Function(hb) hb.OnMat IsNot Nothing)
+                If placed IsNot Nothing Then
+                    CanHold = (Me Is placed.OnMat)
 
                     Exit Function
                 End If

@@ -55,4 +55,26 @@ Public Class BoutTests
             Assert.Equal(0, BoutOverlaps(mat.GetBout(i), i))
         Next
     End Sub
+
+    <Fact>
+    Public Sub UnderTheHomeTeamRuleRestartKeepsAHomeWrestlersBoutsOnOneMat()
+        Dim home = NewTeam("HOM", "Ann,Lee,70,10,2,3")
+        Dim away = NewTeam("AWY", "Bob,Ray,72,10,2,3", "Cal,Day,72,10,2,3")
+        StartMeet(6, home, away)
+        Pairings.My.Settings.HomeTeamMatRule = True
+        Dim first As New Bout, second As New Bout
+        first.AddBout(home.GetMember(0), away.GetMember(0), Nothing)
+        second.AddBout(home.GetMember(0), away.GetMember(1), Nothing)
+        Assert.Same(first.OnMat, second.OnMat)
+
+        ' As the restart does: every bout off its mat, then placed again in mat order, which an
+        ' optimised mat may have turned around.
+        For Each b In {first, second}
+            b.OnMat.Bouts.Clear()
+            b.OnMat = Nothing
+        Next
+        second.AssignNewMat()
+        first.AssignNewMat()
+        Assert.Same(second.OnMat, first.OnMat)
+    End Sub
 End Class
